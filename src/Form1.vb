@@ -40,7 +40,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
-        Process.Start("https://files.example/open?id=file06")
+        Process.Start("https://files.example/open?id=file08")
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
